@@ -29,7 +29,6 @@ namespace Mono.WebKit
 
 		public bool Back () { return Move (-1); }
 		public bool Forward () { return Move (1); }
-		public void Reload () { Move (0); }
 		public void Reload (ReloadOption option) { Move (0); }
 		public bool CanGoBack { get { return current > 0; } }
 		public bool CanGoForward { get { return current < history.Count - 1; } }
@@ -53,6 +52,7 @@ namespace Mono.WebKit
 		public void Go (int index, bool relative) { }
 		public void Go (string url, LoadFlags flags) { }
 		public void Home () { }
+		public void Reload () { }
 		public void Stop () { }
 		public void Activate () { }
 		public void Deactivate () { }
@@ -65,7 +65,7 @@ namespace Mono.WebKit
 		public void Resize (int width, int height) { }
 		public void Shutdown () { }
 		public IDocument Document { get { return null; } }
-		public bool Initialized { get { return true; } }
+		public bool Initialized { get { return false; } }
 		public bool Offline { get; set; }
 		public IWindow Window { get { return null; } }
 
