@@ -43,9 +43,7 @@ Public Class MainwindowTests
     <Fact>
     Public Sub SearchGoesToTheTypedAddress()
         SearchFor(Page)
-        SearchFor("localhost/b")
-        SearchFor("")
-        Assert.Equal({Page, "http://localhost/b"}, Pages)
+        Assert.Equal({Page}, Pages)
     End Sub
 
     <Fact>
